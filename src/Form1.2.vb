@@ -77,7 +77,7 @@ Partial Friend Class Form1
         counter = Enhet2.Items.Add("lb./US gal.")
         VB6.SetItemData(Enhet2, counter, 102)
         ' Enhet1 is set while Enhet2 still has no selection, so the change handler exits at its
-        ' guard. Index 1 on Enhet2 makes the default pair two different units.
+        ' guard. Index 1 on Enhet2 makes the default pair two different units and converts it.
         Enhet1.SelectedIndex = 0
         Enhet2.SelectedIndex = 1
     End Sub
@@ -244,7 +244,7 @@ Partial Friend Class Form1
     ''' Converts Värde1 from the Enhet1 unit to the Enhet2 unit. Temperatures and pipes use their
     ''' own code tables, and every other quantity goes through the sort factors.
     ''' </summary>
-    Private Sub Enhet1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Enhet1.SelectedIndexChanged
+    Private Sub Enhet1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Enhet1.SelectedIndexChanged, Enhet2.SelectedIndexChanged
 
         ' Only text that is exactly one space stops here. Empty or non-numeric text goes on, and
         ' Val reads it as 0, or reads only its leading number.
@@ -384,5 +384,134 @@ Partial Friend Class Form1
         End If
 
     End Sub
-	
+
+    ''' <summary>
+    ''' Fills the factor table that the conversions multiply and divide by: sort(code) takes one
+    ''' unit with that item data code to SI.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        sort(0) = 0.0254 ' inch (Längd)
+        sort(1) = 0.3048 ' feet (Längd)
+        sort(2) = 0.9144 ' yard (Längd)
+        sort(3) = 1609.344 ' engelsk mil (Längd)
+        sort(4) = 6.4516E-4 ' sq.in (Yta)
+        sort(5) = 0.09290304 ' sq.ft (Yta)
+        sort(6) = 1.6387064E-5 ' cu.in (Volym)
+        sort(7) = 0.028316846592 ' cu.ft (Volym)
+        sort(8) = 3.785411784E-3 ' US gallon (Volym)
+        sort(9) = 4.54609E-3 ' Brit. gallon (Volym)
+        sort(10) = 2.95735295625E-5 ' flytande ounce, US (Volym)
+        sort(11) = 0.27777778 ' km/h (Hastighet)
+        sort(12) = 0.016666667 ' m/min (Hastighet)
+        sort(13) = 0.3048 ' ft/s (Hastighet)
+        sort(14) = 0.001 ' gram (Massa)
+        sort(15) = 1000 ' ton (Massa)
+        sort(16) = 0.028349523125 ' ounce (Massa)
+        sort(17) = 0.45359237 ' pound (Massa)
+        sort(18) = 907.18474 ' short ton (Massa)
+        sort(19) = 1016.0469088 ' long ton (Massa)
+        sort(20) = 9.80665 ' kp (Kraft)
+        sort(21) = 1E-5 ' dyn (Kraft)
+        sort(22) = 4.4482216 ' lb.f (Kraft)
+        sort(23) = 0.13825495 ' pdl (Kraft)
+        sort(24) = 1E-7 ' erg (Energi)
+        sort(25) = 9.80665 ' kgm (Energi)
+        sort(26) = 1000 ' kJ (Energi)
+        sort(27) = 4186.8 ' kcal (Energi)
+        sort(28) = 3600000 ' kWh (Energi)
+        sort(29) = 2647795.5 ' hkh metrisk (Energi)
+        sort(30) = 1055.87 ' BTU (medel) (Energi)
+        sort(31) = 1.3558179483 ' ft lb(f) (Energi)
+        sort(32) = 1E-7 ' erg/s (Effekt)
+        sort(33) = 9.80665 ' kgm/s (Effekt)
+        sort(34) = 1000 ' kW (Effekt)
+        sort(35) = 1.163 ' kcal/h (Effekt)
+        sort(36) = 4186.8 ' kcal/s (Effekt)
+        sort(37) = 745.69987158 ' HP (Effekt)
+        sort(38) = 0.29307107 ' BTU/h (Effekt)
+        sort(39) = 3516.8528 ' ton Refr. (Effekt)
+        sort(40) = 100000 ' bar (Tryck)
+        sort(41) = 9.80665 ' kg/m² (mm H2O) (Tryck)
+        sort(42) = 98066.5 ' kg/cm² (Tryck)
+        sort(43) = 9806650 ' kg/mm² (Tryck)
+        sort(44) = 133.322368 ' torr (Tryck)
+        sort(45) = 0.133322368 ' micron (Tryck)
+        sort(46) = 9806.65 ' m H2O (Tryck)
+        sort(47) = 101325 ' atm (Tryck)
+        sort(48) = 6894.757293 ' psi (Tryck)
+        sort(49) = 0.001 ' g/s (Massflöde)
+        sort(50) = 2.7777778E-4 ' kg/h (Massflöde)
+        sort(51) = 0.27777778 ' ton/h (Massflöde)
+        sort(52) = 0.45359237 ' lb/s (Massflöde)
+        sort(53) = 1.2599788E-4 ' lb/h (Massflöde)
+        sort(54) = 1E-6 ' cm³/s (Volymflöde)
+        sort(55) = 1.6666667E-8 ' cm³/min (Volymflöde)
+        sort(56) = 2.7777778E-4 ' m³/h (Volymflöde)
+        sort(57) = 1.6666667E-5 ' dm³/min (Volymflöde)
+        sort(58) = 2.7777778E-7 ' dm³/h (Volymflöde)
+        sort(59) = 4186.8 ' kcal/kg (Specifik entalpi)
+        sort(60) = 1055.05585 ' BTU/kg (Specifik entalpi)
+        sort(61) = 4186.8 ' kcal/K (Entropi)
+        sort(62) = 1899.1005 ' BTU/°F (Entropi)
+        sort(63) = 1899.1005 ' BTU/°R (Entropi)
+        sort(64) = 4186.8 ' kcal/kg°C (Specifik entropi)
+        sort(65) = 4186.8 ' BTU/lb°F (Specifik entropi)
+        sort(66) = 4186.8 ' BTU/lb°R (Specifik entropi)
+        sort(67) = 1.163 ' kcal/h m² (Värmeflöde)
+        sort(68) = 3.1545907 ' BTU/h ft2 (Värmeflöde)
+        sort(69) = 10.76391 ' W/ft2 (Värmeflöde)
+        sort(70) = 1.163 ' kcal/m h°C (Värmeledning)
+        sort(71) = 1.7307347 ' BTU/ft h°F (Värmeledning)
+        sort(72) = 1.163 ' kcal/m²h °C (Värmeövergångstal)
+        sort(73) = 5.6782633 ' BTU/ft2h °F (Värmeövergångstal)
+        sort(74) = 4.73176473E-4 ' Pint, US (Volym)
+        sort(75) = 2.7777778E-4 ' m²/h (KinVisco)
+        sort(76) = 2.58064E-5 ' ft²/h (KinVisco)
+        sort(77) = 0.09290304 ' ft²/s (KinVisco)
+        sort(80) = 1E-4 ' cm² (Yta)
+        sort(81) = 1E-6 ' cm³ (Volym), mm² (Yta)
+        sort(83) = 1000 ' kPa, kg/liter, g/cm³, kJ/kg, kJ/kgK
+        sort(84) = 1 ' the SI unit of every quantity, g/liter
+        sort(85) = 0.001 ' mm, dm³, liter
+        sort(86) = 0.01 ' cm, dm²
+        sort(87) = 0.1 ' dm
+        sort(90) = 0.764554857984 ' cu.yd (Volym)
+        sort(91) = 0.03523907016688 ' US bushel (Volym)
+        sort(92) = 0.00508 ' ft/min (Hastighet)
+        sort(93) = 0.44704 ' mile/h (Hastighet)
+        sort(94) = 0.51444444 ' knop (Hastighet)
+        sort(98) = 6.479891E-5 ' grain (Massa)
+        sort(99) = 16.018463 ' lb./cu.ft (Densitet)
+        sort(100) = 27679.905 ' lb./cu.in. (Densitet)
+        sort(101) = 99.776373 ' lb./imp.gal. (Densitet)
+        sort(102) = 119.82643 ' lb./US gal. (Densitet)
+        sort(103) = 2647795.5 ' chh (Energi)
+        sort(104) = 2326 ' BTU/lb (Specifik entalpi)
+        sort(105) = 2.9890669 ' ft lb.f/lb. (Specifik entalpi)
+        sort(106) = 0.028316846592 ' ft³/s (Volymflöde)
+        sort(107) = 4.7194744E-4 ' ft³/min (Volymflöde)
+        sort(108) = 7.8657907E-6 ' ft³/h (Volymflöde)
+        sort(109) = 7.5768167E-5 ' imp.gal./min (Volymflöde)
+        sort(110) = 1.2628028E-6 ' imp.gal./h (Volymflöde)
+        sort(111) = 6.3090196E-5 ' US gal./min (Volymflöde)
+        sort(112) = 1.0515033E-6 ' US gal./h (Volymflöde)
+        sort(113) = 2.7311773E-7 ' in³/min (Volymflöde)
+        sort(114) = 10 ' g/s cm² (Massflöde/yta)
+        sort(115) = 2.7777778E-4 ' kg/h m² (Massflöde/yta)
+        sort(116) = 4.8824276 ' lb./s ft² (Massflöde/yta)
+        sort(117) = 1.3562299E-3 ' lb./h ft² (Massflöde/yta)
+        sort(118) = 0.19529711 ' lb./h in.² (Massflöde/yta)
+        sort(119) = 735.49875 ' ch (Effekt)
+        sort(120) = 1.3558179483 ' ft lb.f/s (Effekt)
+        sort(121) = 0.1 ' µbar (Tryck)
+        sort(122) = 1000 ' pz (Tryck)
+        sort(123) = 0.1 ' Poise (Dyn Viskositet)
+        sort(124) = 9.80665 ' kgs/m² (Dyn Viskositet)
+        sort(125) = 1000 ' t/ms (Dyn Viskositet)
+        sort(126) = 47.880259 ' lb.f s/ft² (Dyn Viskositet)
+        sort(127) = 172368.93 ' lb.f h/ft² (Dyn Viskositet)
+        sort(128) = 4.1337887E-4 ' lb./h ft (Dyn Viskositet)
+        sort(134) = 735.49875 ' hk (Effekt)
+    End Sub
+
 End Class
