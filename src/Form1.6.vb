@@ -284,6 +284,162 @@ Slut:
 		Enhet2.SelectedIndex = 1
 		
 	End Sub
+	Private Sub Hastighet_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Hastighet.Enter
+		Dim v_n As Integer
+		Dim v As Integer
+		
+		vvsrör.Checked = False
+		Köldmedierör.Checked = False
+		
+		Enhet1.Items.Clear()
+		Enhet2.Items.Clear()
+		
+		v_n = Enhet1.Items.Add("m/s SI")
+		VB6.SetItemData(Enhet1, v_n, 84) 'Unik Id nummer. INTE index
+		v_n = Enhet1.Items.Add("km/h")
+		VB6.SetItemData(Enhet1, v_n, 11) 'Unik Id nummer. INTE index
+		v_n = Enhet1.Items.Add("m/min")
+		VB6.SetItemData(Enhet1, v_n, 12) 'Unik Id nummer. INTE index
+		v_n = Enhet1.Items.Add("ft/s")
+		VB6.SetItemData(Enhet1, v_n, 13) 'Unik Id nummer. INTE index
+		v_n = Enhet1.Items.Add("ft/min")
+		VB6.SetItemData(Enhet1, v_n, 92) 'Unik Id nummer. INTE index
+		v_n = Enhet1.Items.Add("mile/h")
+		VB6.SetItemData(Enhet1, v_n, 93) 'Unik Id nummer. INTE index
+		v_n = Enhet1.Items.Add("knop")
+		VB6.SetItemData(Enhet1, v_n, 94) 'Unik Id nummer. INTE index
+		
+		v = Enhet2.Items.Add("m/s SI")
+		VB6.SetItemData(Enhet2, v, 84) 'Unik Id nummer. INTE index
+		v = Enhet2.Items.Add("km/h")
+		VB6.SetItemData(Enhet2, v, 11) 'Unik Id nummer. INTE index
+		v = Enhet2.Items.Add("m/min")
+		VB6.SetItemData(Enhet2, v, 12) 'Unik Id nummer. INTE index
+		v = Enhet2.Items.Add("ft/s")
+		VB6.SetItemData(Enhet2, v, 13) 'Unik Id nummer. INTE index
+		v = Enhet2.Items.Add("ft/min")
+		VB6.SetItemData(Enhet2, v, 92) 'Unik Id nummer. INTE index
+		v = Enhet2.Items.Add("mile/h")
+		VB6.SetItemData(Enhet2, v, 93) 'Unik Id nummer. INTE index
+		v = Enhet2.Items.Add("knop")
+		VB6.SetItemData(Enhet2, v, 94) 'Unik Id nummer. INTE index
+		
+		Enhet1.SelectedIndex = 0
+		Enhet2.SelectedIndex = 1
+	End Sub
+	Private Sub Kraft_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Kraft.Enter
+		Dim k_n As Integer
+		Dim k As Integer
+		
+		vvsrör.Checked = False
+		Köldmedierör.Checked = False
+		
+		Enhet1.Items.Clear()
+		Enhet2.Items.Clear()
+		
+		k_n = Enhet1.Items.Add("Newton (N) SI")
+		VB6.SetItemData(Enhet1, k_n, 84) 'Unik Id nummer. INTE index
+		k_n = Enhet1.Items.Add("kN")
+		VB6.SetItemData(Enhet1, k_n, 83) 'Unik Id nummer. INTE index
+		k_n = Enhet1.Items.Add("kp")
+		VB6.SetItemData(Enhet1, k_n, 20) 'Unik Id nummer. INTE index
+		k_n = Enhet1.Items.Add("dyn")
+		VB6.SetItemData(Enhet1, k_n, 21) 'Unik Id nummer. INTE index
+		k_n = Enhet1.Items.Add("lb.f")
+		VB6.SetItemData(Enhet1, k_n, 22) 'Unik Id nummer. INTE index
+		k_n = Enhet1.Items.Add("pdl")
+		VB6.SetItemData(Enhet1, k_n, 23) 'Unik Id nummer. INTE index
+		
+		k = Enhet2.Items.Add("Newton (N) SI")
+		VB6.SetItemData(Enhet2, k, 84) 'Unik Id nummer. INTE index
+		k = Enhet2.Items.Add("kN")
+		VB6.SetItemData(Enhet2, k, 83) 'Unik Id nummer. INTE index
+		k = Enhet2.Items.Add("kp")
+		VB6.SetItemData(Enhet2, k, 20) 'Unik Id nummer. INTE index
+		k = Enhet2.Items.Add("dyn")
+		VB6.SetItemData(Enhet2, k, 21) 'Unik Id nummer. INTE index
+		k = Enhet2.Items.Add("lb.f")
+		VB6.SetItemData(Enhet2, k, 22) 'Unik Id nummer. INTE index
+		k = Enhet2.Items.Add("pdl")
+		VB6.SetItemData(Enhet2, k, 23) 'Unik Id nummer. INTE index
+		
+		Enhet1.SelectedIndex = 0
+		Enhet2.SelectedIndex = 1
+	End Sub
+	Private Sub Entropi_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Entropi.Enter
+		Dim s_n As Integer
+		Dim s As Integer
+		
+		vvsrör.Checked = False
+		Köldmedierör.Checked = False
+		
+		Enhet1.Items.Clear()
+		Enhet2.Items.Clear()
+		
+		s_n = Enhet1.Items.Add("J/K SI")
+		VB6.SetItemData(Enhet1, s_n, 84) 'Unik Id nummer. INTE index
+		s_n = Enhet1.Items.Add("kJ/K")
+		VB6.SetItemData(Enhet1, s_n, 83) 'Unik Id nummer. INTE index
+		s_n = Enhet1.Items.Add("kcal/K")
+		VB6.SetItemData(Enhet1, s_n, 61) 'Unik Id nummer. INTE index
+		s_n = Enhet1.Items.Add("BTU/°F")
+		VB6.SetItemData(Enhet1, s_n, 62) 'Unik Id nummer. INTE index
+		s_n = Enhet1.Items.Add("BTU/°R")
+		VB6.SetItemData(Enhet1, s_n, 63) 'Unik Id nummer. INTE index
+		
+		s = Enhet2.Items.Add("J/K SI")
+		VB6.SetItemData(Enhet2, s, 84) 'Unik Id nummer. INTE index
+		s = Enhet2.Items.Add("kJ/K")
+		VB6.SetItemData(Enhet2, s, 83) 'Unik Id nummer. INTE index
+		s = Enhet2.Items.Add("kcal/K")
+		VB6.SetItemData(Enhet2, s, 61) 'Unik Id nummer. INTE index
+		s = Enhet2.Items.Add("BTU/°F")
+		VB6.SetItemData(Enhet2, s, 62) 'Unik Id nummer. INTE index
+		s = Enhet2.Items.Add("BTU/°R")
+		VB6.SetItemData(Enhet2, s, 63) 'Unik Id nummer. INTE index
+		
+		Enhet1.SelectedIndex = 0
+		Enhet2.SelectedIndex = 1
+	End Sub
+	Private Sub KinVisco_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles KinVisco.Enter
+		Dim n_n As Integer
+		Dim n As Integer
+		
+		vvsrör.Checked = False
+		Köldmedierör.Checked = False
+		
+		Enhet1.Items.Clear()
+		Enhet2.Items.Clear()
+		
+		n_n = Enhet1.Items.Add("m²/s SI")
+		VB6.SetItemData(Enhet1, n_n, 84) 'Unik Id nummer. INTE index
+		n_n = Enhet1.Items.Add("cSt (mm²/s)")
+		VB6.SetItemData(Enhet1, n_n, 81) 'Unik Id nummer. INTE index
+		n_n = Enhet1.Items.Add("St (cm²/s)")
+		VB6.SetItemData(Enhet1, n_n, 80) 'Unik Id nummer. INTE index
+		n_n = Enhet1.Items.Add("m²/h")
+		VB6.SetItemData(Enhet1, n_n, 75) 'Unik Id nummer. INTE index
+		n_n = Enhet1.Items.Add("ft²/s")
+		VB6.SetItemData(Enhet1, n_n, 77) 'Unik Id nummer. INTE index
+		n_n = Enhet1.Items.Add("ft²/h")
+		VB6.SetItemData(Enhet1, n_n, 76) 'Unik Id nummer. INTE index
+		
+		n = Enhet2.Items.Add("m²/s SI")
+		VB6.SetItemData(Enhet2, n, 84) 'Unik Id nummer. INTE index
+		n = Enhet2.Items.Add("cSt (mm²/s)")
+		VB6.SetItemData(Enhet2, n, 81) 'Unik Id nummer. INTE index
+		n = Enhet2.Items.Add("St (cm²/s)")
+		VB6.SetItemData(Enhet2, n, 80) 'Unik Id nummer. INTE index
+		n = Enhet2.Items.Add("m²/h")
+		VB6.SetItemData(Enhet2, n, 75) 'Unik Id nummer. INTE index
+		n = Enhet2.Items.Add("ft²/s")
+		VB6.SetItemData(Enhet2, n, 77) 'Unik Id nummer. INTE index
+		n = Enhet2.Items.Add("ft²/h")
+		VB6.SetItemData(Enhet2, n, 76) 'Unik Id nummer. INTE index
+		
+		Enhet1.SelectedIndex = 0
+		Enhet2.SelectedIndex = 1
+	End Sub
 	Private Sub Yta_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Yta.Enter
 		Dim q As Integer
 		Dim q_n As Integer
