@@ -11,6 +11,7 @@ Partial Class Form1
 		Me.ToolTipMain = New System.Windows.Forms.ToolTip(components)
 		Me.MainMenu1 = New System.Windows.Forms.MenuStrip
 		Me.Arkiv = New System.Windows.Forms.ToolStripMenuItem
+		Me.Utskriftsformat = New System.Windows.Forms.ToolStripMenuItem
 		Me.Skrivut = New System.Windows.Forms.ToolStripMenuItem
 		Me.Avsluta = New System.Windows.Forms.ToolStripMenuItem
 		Me.Redigera = New System.Windows.Forms.ToolStripMenuItem
@@ -76,10 +77,15 @@ Partial Class Form1
 		'
 		'Arkiv
 		'
-		Me.Arkiv.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Skrivut, Me.Avsluta})
+		Me.Arkiv.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Utskriftsformat, Me.Skrivut, Me.Avsluta})
 		Me.Arkiv.Name = "Arkiv"
 		Me.Arkiv.Size = New System.Drawing.Size(46, 20)
 		Me.Arkiv.Text = "Arkiv"
+		'
+		'Utskriftsformat
+		'
+		Me.Utskriftsformat.Name = "Utskriftsformat"
+		Me.Utskriftsformat.Text = "Utskriftsformat"
 		'
 		'Skrivut
 		'

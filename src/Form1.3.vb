@@ -177,6 +177,11 @@ Partial Friend Class Form1
         End If
 	End Sub
 	
+	Private Sub kopiera_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles kopiera.Click
+		' The board is replaced by the current line, written as Läggtill_Click writes one.
+		Textbord.Text = Värde1.Text & " " & Enhet1.Text & " = " & Värde2.Text & " " & Enhet2.Text
+	End Sub
+	
 	Private Sub Längd_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Längd.Enter
 		Dim NewIndex, MyIndex As Integer
 		MyIndex = - 1
@@ -399,6 +404,10 @@ Partial Friend Class Form1
         Enhet1.SelectedIndex = 0
         Enhet2.SelectedIndex = 1
     End Sub
+	
+	Public Sub Utskriftsformat_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Utskriftsformat.Click
+		PrintFormat.DefInstance.ShowDialog()
+	End Sub
 	
 	Public Sub Skrivut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Skrivut.Click
         Dim Dokumen As String = ""

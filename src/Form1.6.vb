@@ -577,6 +577,9 @@ Slut:
 		Dim StringHeight As Integer = e.Graphics.MeasureString(Textbord.Text, printFont).Height
 		' The disclaimer sits 5 units below the measured end of the body text (45 + height + 5).
 		e.Graphics.DrawString("Användaren ansvarar ensam för resultatet.", printFont, Brushes.Black, leftMargin, topMargin + 50 + StringHeight)
+		' The header from Utskriftsformat stands just above the margin box and the footer just below it.
+		e.Graphics.DrawString(Header, printFont, Brushes.Black, leftMargin, topMargin - printFont.GetHeight(e.Graphics))
+		e.Graphics.DrawString(Footer, printFont, Brushes.Black, leftMargin, topMargin + paperHeight)
 	End Sub
 	
 	Private Sub Kopieraallt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kopieraallt.Click

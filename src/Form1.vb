@@ -73,6 +73,7 @@ Partial Friend Class Form1
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
 	Public ToolTipMain As System.Windows.Forms.ToolTip
+	Public WithEvents Utskriftsformat As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents Skrivut As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents Avsluta As System.Windows.Forms.ToolStripMenuItem
 	Public WithEvents Arkiv As System.Windows.Forms.ToolStripMenuItem

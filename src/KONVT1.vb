@@ -14,5 +14,8 @@ Module KONVT1
     Public vvsRörA(32, 8) As Single
     Public Rör(13, 8) As Single
     Public NR As String = ""
+    ' Sidhuvud and sidfot from Utskriftsformat, drawn on each printed page
+    Public Header As String = ""
+    Public Footer As String = ""
 
 End Module

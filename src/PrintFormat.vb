@@ -36,9 +36,10 @@ Partial Friend Class PrintFormat
 		Dim RightMargin As Double = Val(Me.TextRight.Text)
 		Dim TopMargin As Double = Val(Me.TextTop.Text)
 		BottomMargin = Val(Me.TextBottom.Text)
+		' The main window prints with these margins, turned from cm into hundredths of an inch.
+		Form1.DefInstance.PrintDocument1.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(LeftMargin / 2.54 * 100, RightMargin / 2.54 * 100, TopMargin / 2.54 * 100, BottomMargin / 2.54 * 100)
 
-		Dim Footer As String
-		Dim Header As String = Me.TextHeader.Text
+		Header = Me.TextHeader.Text
 		Footer = Me.TextFooter.Text
 
 		Me.Close()
