@@ -195,10 +195,12 @@ Public Class Form1Tests
 
 	' Dark pixels in the rows from top to bottom, over 200 pixels from x on.
 	Private Shared Function Ink(ByVal page As Bitmap, ByVal x As Integer, ByVal top As Integer, ByVal bottom As Integer) As Integer
+		Dim dark As Integer = 0
 		For y = top To bottom
 			For i = x To x + 199
-				If page.GetPixel(i, y).GetBrightness() < 0.5 Then Ink += 1
+				If page.GetPixel(i, y).GetBrightness() < 0.5 Then dark += 1
 			Next
 		Next
+		Return dark
 	End Function
 End Class
