@@ -34,6 +34,7 @@ Partial Friend Class Form1
         ctr = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         ' Clearing leaves both lists with no selection, which the guard in
         ' Enhet1_SelectedIndexChanged checks for.
         Enhet1.Items.Clear()
@@ -88,6 +89,7 @@ Partial Friend Class Form1
         ctr = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         Enhet1.Items.Clear()
         Enhet2.Items.Clear()
 
@@ -130,6 +132,7 @@ Partial Friend Class Form1
         ctr = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         Enhet1.Items.Clear()
         Enhet2.Items.Clear()
 
@@ -192,6 +195,7 @@ Partial Friend Class Form1
         ctr = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         Enhet1.Items.Clear()
         Enhet2.Items.Clear()
 

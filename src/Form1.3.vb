@@ -190,6 +190,7 @@ Partial Friend Class Form1
 		' once because Checked is now False, so they cannot refill the lists after this point.
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
         ' Both lists are emptied before adding, otherwise entering the same group twice would list
         ' every unit twice.
         Enhet1.Items.Clear()
@@ -244,6 +245,7 @@ Partial Friend Class Form1
 
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         Enhet1.Items.Clear()
         Enhet2.Items.Clear()
         NewIndex = Enhet1.Items.Add("kilogram (kg) SI")
@@ -292,6 +294,7 @@ Partial Friend Class Form1
 
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         Enhet1.Items.Clear()
         Enhet2.Items.Clear()
         NewIndex = Enhet1.Items.Add("kg/s SI")
@@ -336,6 +339,7 @@ Partial Friend Class Form1
 
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         Enhet1.Items.Clear()
         Enhet2.Items.Clear()
 
@@ -376,6 +380,7 @@ Partial Friend Class Form1
 
         vvsrör.Checked = False
         Köldmedierör.Checked = False
+        Temperaturer.Checked = False
         Enhet1.Items.Clear()
         Enhet2.Items.Clear()
 

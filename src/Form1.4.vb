@@ -20,6 +20,7 @@ Partial Friend Class Form1
 		' these unit lists.
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		'Tömmer boxarna
 		Enhet1.Items.Clear()
@@ -107,6 +108,7 @@ Partial Friend Class Form1
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		'Tömmer boxarna
 		Enhet1.Items.Clear()
@@ -188,6 +190,7 @@ Partial Friend Class Form1
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		'Tömmer boxarna
 		Enhet1.Items.Clear()

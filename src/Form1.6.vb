@@ -187,10 +187,10 @@ Slut:
 		q = -1
 		q_n = -1
 		
-		' Unchecking the pipe buttons sends TextChanged to the generic factor branch, unless
-		' Temperaturer is checked.
+		' Unchecking the pipe buttons and Temperaturer sends TextChanged to the generic factor branch.
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -231,6 +231,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -261,6 +262,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -290,6 +292,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -333,6 +336,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -372,6 +376,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -407,6 +412,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -449,6 +455,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()
@@ -491,6 +498,7 @@ Slut:
 		
 		vvsrör.Checked = False
 		Köldmedierör.Checked = False
+		Temperaturer.Checked = False
 		
 		Enhet1.Items.Clear()
 		Enhet2.Items.Clear()

@@ -87,6 +87,18 @@ Public Class Form1Tests
 	End Sub
 
 	<Fact>
+	Public Sub AfterTemperaturer_AQuantityChosenWithTheMouse_ConvertsItsDefaultPair()
+		f.Värde1.Text = "1"
+		Choose(f.Temperaturer)
+		' The mouse focuses the button first, so Enter runs before the click checks it.
+		f.Värde1.Focus()
+		f.Längd.Focus()
+		Application.DoEvents()
+		f.Längd.Checked = True
+		Assert.Equal("10", f.Värde2.Text)
+	End Sub
+
+	<Fact>
 	Public Sub PipeTables_GiveTheChosenSizesFigure()
 		f.Värde1.Text = "10"
 		Choose(f.Köldmedierör)
