@@ -577,6 +577,7 @@ Slut:
 		Dim StringWidth As Integer = e.Graphics.MeasureString("Enhetskonvertering Ver 3.0", printFont).Width / 2
 		
 		e.Graphics.DrawString("Enhetskonvertering Ver 3.0", printFont, Brushes.Black, PageCenter - StringWidth, topMargin)
+		printFont.Dispose()
 		printFont = New Font("Times New Roman", 14)
 		' The body starts 45 units below the top margin. The measurement below uses the same 14 pt
 		' font, so the disclaimer follows the drawn text.
@@ -588,6 +589,7 @@ Slut:
 		' The header from Utskriftsformat stands just above the margin box and the footer just below it.
 		e.Graphics.DrawString(Header, printFont, Brushes.Black, leftMargin, topMargin - printFont.GetHeight(e.Graphics))
 		e.Graphics.DrawString(Footer, printFont, Brushes.Black, leftMargin, topMargin + paperHeight)
+		printFont.Dispose()
 	End Sub
 	
 	Private Sub Kopieraallt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kopieraallt.Click
