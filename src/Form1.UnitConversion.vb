@@ -29,9 +29,9 @@ Partial Friend Class Form1
     ''' lookup.
     ''' </summary>
     Private Sub Densitet_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Densitet.Enter
-        Dim ctr As Integer
-        Dim counter As Integer = -1
-        ctr = -1
+        Dim i1 As Integer
+        Dim i2 As Integer = -1
+        i1 = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
         Temperaturer.Checked = False
@@ -41,42 +41,42 @@ Partial Friend Class Form1
         Enhet2.Items.Clear()
 
 
-        ctr = Enhet1.Items.Add("kg/m³ SI")
+        i1 = Enhet1.Items.Add("kg/m³ SI")
         ' Conversion reads only this item data code, never the display text, so each code must be
         ' the key that sort uses for this unit's factor.
-        VB6.SetItemData(Enhet1, ctr, 84)
-        ctr = Enhet1.Items.Add("kg/liter")
-        VB6.SetItemData(Enhet1, ctr, 83)
-        ctr = Enhet1.Items.Add("g/cm³")
+        VB6.SetItemData(Enhet1, i1, 84)
+        i1 = Enhet1.Items.Add("kg/liter")
+        VB6.SetItemData(Enhet1, i1, 83)
+        i1 = Enhet1.Items.Add("g/cm³")
         ' g/cm³ shares code 83 with kg/liter, and g/liter shares 84 with kg/m³, because each pair
         ' is the same quantity. Code 84 marks the SI unit in every list.
-        VB6.SetItemData(Enhet1, ctr, 83)
-        ctr = Enhet1.Items.Add("g/liter")
-        VB6.SetItemData(Enhet1, ctr, 84)
-        ctr = Enhet1.Items.Add("lb./cu.ft")
-        VB6.SetItemData(Enhet1, ctr, 99)
-        ctr = Enhet1.Items.Add("lb./cu.in.")
-        VB6.SetItemData(Enhet1, ctr, 100)
-        ctr = Enhet1.Items.Add("lb./imp.gal.")
-        VB6.SetItemData(Enhet1, ctr, 101)
-        ctr = Enhet1.Items.Add("lb./US gal.")
-        VB6.SetItemData(Enhet1, ctr, 102)
-        counter = Enhet2.Items.Add("kg/m³ SI")
-        VB6.SetItemData(Enhet2, counter, 84)
-        counter = Enhet2.Items.Add("kg/liter")
-        VB6.SetItemData(Enhet2, counter, 83)
-        counter = Enhet2.Items.Add("g/cm³")
-        VB6.SetItemData(Enhet2, counter, 83)
-        counter = Enhet2.Items.Add("g/liter")
-        VB6.SetItemData(Enhet2, counter, 84)
-        counter = Enhet2.Items.Add("lb./cu.ft")
-        VB6.SetItemData(Enhet2, counter, 99)
-        counter = Enhet2.Items.Add("lb./cu.in.")
-        VB6.SetItemData(Enhet2, counter, 100)
-        counter = Enhet2.Items.Add("lb./imp.gal.")
-        VB6.SetItemData(Enhet2, counter, 101)
-        counter = Enhet2.Items.Add("lb./US gal.")
-        VB6.SetItemData(Enhet2, counter, 102)
+        VB6.SetItemData(Enhet1, i1, 83)
+        i1 = Enhet1.Items.Add("g/liter")
+        VB6.SetItemData(Enhet1, i1, 84)
+        i1 = Enhet1.Items.Add("lb./cu.ft")
+        VB6.SetItemData(Enhet1, i1, 99)
+        i1 = Enhet1.Items.Add("lb./cu.in.")
+        VB6.SetItemData(Enhet1, i1, 100)
+        i1 = Enhet1.Items.Add("lb./imp.gal.")
+        VB6.SetItemData(Enhet1, i1, 101)
+        i1 = Enhet1.Items.Add("lb./US gal.")
+        VB6.SetItemData(Enhet1, i1, 102)
+        i2 = Enhet2.Items.Add("kg/m³ SI")
+        VB6.SetItemData(Enhet2, i2, 84)
+        i2 = Enhet2.Items.Add("kg/liter")
+        VB6.SetItemData(Enhet2, i2, 83)
+        i2 = Enhet2.Items.Add("g/cm³")
+        VB6.SetItemData(Enhet2, i2, 83)
+        i2 = Enhet2.Items.Add("g/liter")
+        VB6.SetItemData(Enhet2, i2, 84)
+        i2 = Enhet2.Items.Add("lb./cu.ft")
+        VB6.SetItemData(Enhet2, i2, 99)
+        i2 = Enhet2.Items.Add("lb./cu.in.")
+        VB6.SetItemData(Enhet2, i2, 100)
+        i2 = Enhet2.Items.Add("lb./imp.gal.")
+        VB6.SetItemData(Enhet2, i2, 101)
+        i2 = Enhet2.Items.Add("lb./US gal.")
+        VB6.SetItemData(Enhet2, i2, 102)
         ' Enhet1 is set while Enhet2 still has no selection, so the change handler exits at its
         ' guard. Index 1 on Enhet2 makes the default pair two different units and converts it.
         Enhet1.SelectedIndex = 0
@@ -84,9 +84,9 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub DynVisco_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DynVisco.Enter
-        Dim ctr As Integer
-        Dim counter As Integer = -1
-        ctr = -1
+        Dim i1 As Integer
+        Dim i2 As Integer = -1
+        i1 = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
         Temperaturer.Checked = False
@@ -94,42 +94,42 @@ Partial Friend Class Form1
         Enhet2.Items.Clear()
 
 
-        ctr = Enhet1.Items.Add("Ns/m² SI")
-        VB6.SetItemData(Enhet1, ctr, 84)
-        ctr = Enhet1.Items.Add("kgs/m²")
-        VB6.SetItemData(Enhet1, ctr, 124)
-        ctr = Enhet1.Items.Add("t/ms")
-        VB6.SetItemData(Enhet1, ctr, 125)
-        ctr = Enhet1.Items.Add("Poise")
-        VB6.SetItemData(Enhet1, ctr, 123)
-        ctr = Enhet1.Items.Add("lb.f s/ft²")
-        VB6.SetItemData(Enhet1, ctr, 126)
-        ctr = Enhet1.Items.Add("lb.f h/ft²")
-        VB6.SetItemData(Enhet1, ctr, 127)
-        ctr = Enhet1.Items.Add("lb./h ft")
-        VB6.SetItemData(Enhet1, ctr, 128)
-        counter = Enhet2.Items.Add("Ns/m² SI")
-        VB6.SetItemData(Enhet2, counter, 84)
-        counter = Enhet2.Items.Add("kgs/m²")
-        VB6.SetItemData(Enhet2, counter, 124)
-        counter = Enhet2.Items.Add("t/ms")
-        VB6.SetItemData(Enhet2, counter, 125)
-        counter = Enhet2.Items.Add("Poise")
-        VB6.SetItemData(Enhet2, counter, 123)
-        counter = Enhet2.Items.Add("lb.f s/ft²")
-        VB6.SetItemData(Enhet2, counter, 126)
-        counter = Enhet2.Items.Add("lb.f h/ft²")
-        VB6.SetItemData(Enhet2, counter, 127)
-        counter = Enhet2.Items.Add("lb./h ft")
-        VB6.SetItemData(Enhet2, counter, 128)
+        i1 = Enhet1.Items.Add("Ns/m² SI")
+        VB6.SetItemData(Enhet1, i1, 84)
+        i1 = Enhet1.Items.Add("kgs/m²")
+        VB6.SetItemData(Enhet1, i1, 124)
+        i1 = Enhet1.Items.Add("t/ms")
+        VB6.SetItemData(Enhet1, i1, 125)
+        i1 = Enhet1.Items.Add("Poise")
+        VB6.SetItemData(Enhet1, i1, 123)
+        i1 = Enhet1.Items.Add("lb.f s/ft²")
+        VB6.SetItemData(Enhet1, i1, 126)
+        i1 = Enhet1.Items.Add("lb.f h/ft²")
+        VB6.SetItemData(Enhet1, i1, 127)
+        i1 = Enhet1.Items.Add("lb./h ft")
+        VB6.SetItemData(Enhet1, i1, 128)
+        i2 = Enhet2.Items.Add("Ns/m² SI")
+        VB6.SetItemData(Enhet2, i2, 84)
+        i2 = Enhet2.Items.Add("kgs/m²")
+        VB6.SetItemData(Enhet2, i2, 124)
+        i2 = Enhet2.Items.Add("t/ms")
+        VB6.SetItemData(Enhet2, i2, 125)
+        i2 = Enhet2.Items.Add("Poise")
+        VB6.SetItemData(Enhet2, i2, 123)
+        i2 = Enhet2.Items.Add("lb.f s/ft²")
+        VB6.SetItemData(Enhet2, i2, 126)
+        i2 = Enhet2.Items.Add("lb.f h/ft²")
+        VB6.SetItemData(Enhet2, i2, 127)
+        i2 = Enhet2.Items.Add("lb./h ft")
+        VB6.SetItemData(Enhet2, i2, 128)
         Enhet1.SelectedIndex = 0
         Enhet2.SelectedIndex = 1
     End Sub
 
     Private Sub EffektN_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EffektN.Enter
-        Dim ctr As Integer
-        Dim counter As Integer = -1
-        ctr = -1
+        Dim i1 As Integer
+        Dim i2 As Integer = -1
+        i1 = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
         Temperaturer.Checked = False
@@ -137,62 +137,62 @@ Partial Friend Class Form1
         Enhet2.Items.Clear()
 
 
-        ctr = Enhet1.Items.Add("Watt (W) SI")
-        VB6.SetItemData(Enhet1, ctr, 84)
-        ctr = Enhet1.Items.Add("kW")
-        VB6.SetItemData(Enhet1, ctr, 34)
-        ctr = Enhet1.Items.Add("kgm/s")
-        VB6.SetItemData(Enhet1, ctr, 33)
-        ctr = Enhet1.Items.Add("erg/s")
-        VB6.SetItemData(Enhet1, ctr, 32)
-        ctr = Enhet1.Items.Add("kcal/h")
-        VB6.SetItemData(Enhet1, ctr, 35)
-        ctr = Enhet1.Items.Add("kcal/s")
-        VB6.SetItemData(Enhet1, ctr, 36)
-        ctr = Enhet1.Items.Add("HP")
-        VB6.SetItemData(Enhet1, ctr, 37)
-        ctr = Enhet1.Items.Add("hk")
-        VB6.SetItemData(Enhet1, ctr, 134)
-        ctr = Enhet1.Items.Add("BTU/h")
-        VB6.SetItemData(Enhet1, ctr, 38)
-        ctr = Enhet1.Items.Add("ton Refr.")
-        VB6.SetItemData(Enhet1, ctr, 39)
-        ctr = Enhet1.Items.Add("ch")
-        VB6.SetItemData(Enhet1, ctr, 119)
-        ctr = Enhet1.Items.Add("ft lb.f/s")
-        VB6.SetItemData(Enhet1, ctr, 120)
-        counter = Enhet2.Items.Add("Watt (W) SI")
-        VB6.SetItemData(Enhet2, counter, 84)
-        counter = Enhet2.Items.Add("kW")
-        VB6.SetItemData(Enhet2, counter, 34)
-        counter = Enhet2.Items.Add("kgm/s")
-        VB6.SetItemData(Enhet2, counter, 33)
-        counter = Enhet2.Items.Add("erg/s")
-        VB6.SetItemData(Enhet2, counter, 32)
-        counter = Enhet2.Items.Add("kcal/h")
-        VB6.SetItemData(Enhet2, counter, 35)
-        counter = Enhet2.Items.Add("kcal/s")
-        VB6.SetItemData(Enhet2, counter, 36)
-        counter = Enhet2.Items.Add("HP")
-        VB6.SetItemData(Enhet2, counter, 37)
-        counter = Enhet2.Items.Add("hk")
-        VB6.SetItemData(Enhet2, counter, 134)
-        counter = Enhet2.Items.Add("BTU/h")
-        VB6.SetItemData(Enhet2, counter, 38)
-        counter = Enhet2.Items.Add("ton Refr.")
-        VB6.SetItemData(Enhet2, counter, 39)
-        counter = Enhet2.Items.Add("ch")
-        VB6.SetItemData(Enhet2, counter, 119)
-        counter = Enhet2.Items.Add("ft lb.f/s")
-        VB6.SetItemData(Enhet2, counter, 120)
+        i1 = Enhet1.Items.Add("Watt (W) SI")
+        VB6.SetItemData(Enhet1, i1, 84)
+        i1 = Enhet1.Items.Add("kW")
+        VB6.SetItemData(Enhet1, i1, 34)
+        i1 = Enhet1.Items.Add("kgm/s")
+        VB6.SetItemData(Enhet1, i1, 33)
+        i1 = Enhet1.Items.Add("erg/s")
+        VB6.SetItemData(Enhet1, i1, 32)
+        i1 = Enhet1.Items.Add("kcal/h")
+        VB6.SetItemData(Enhet1, i1, 35)
+        i1 = Enhet1.Items.Add("kcal/s")
+        VB6.SetItemData(Enhet1, i1, 36)
+        i1 = Enhet1.Items.Add("HP")
+        VB6.SetItemData(Enhet1, i1, 37)
+        i1 = Enhet1.Items.Add("hk")
+        VB6.SetItemData(Enhet1, i1, 134)
+        i1 = Enhet1.Items.Add("BTU/h")
+        VB6.SetItemData(Enhet1, i1, 38)
+        i1 = Enhet1.Items.Add("ton Refr.")
+        VB6.SetItemData(Enhet1, i1, 39)
+        i1 = Enhet1.Items.Add("ch")
+        VB6.SetItemData(Enhet1, i1, 119)
+        i1 = Enhet1.Items.Add("ft lb.f/s")
+        VB6.SetItemData(Enhet1, i1, 120)
+        i2 = Enhet2.Items.Add("Watt (W) SI")
+        VB6.SetItemData(Enhet2, i2, 84)
+        i2 = Enhet2.Items.Add("kW")
+        VB6.SetItemData(Enhet2, i2, 34)
+        i2 = Enhet2.Items.Add("kgm/s")
+        VB6.SetItemData(Enhet2, i2, 33)
+        i2 = Enhet2.Items.Add("erg/s")
+        VB6.SetItemData(Enhet2, i2, 32)
+        i2 = Enhet2.Items.Add("kcal/h")
+        VB6.SetItemData(Enhet2, i2, 35)
+        i2 = Enhet2.Items.Add("kcal/s")
+        VB6.SetItemData(Enhet2, i2, 36)
+        i2 = Enhet2.Items.Add("HP")
+        VB6.SetItemData(Enhet2, i2, 37)
+        i2 = Enhet2.Items.Add("hk")
+        VB6.SetItemData(Enhet2, i2, 134)
+        i2 = Enhet2.Items.Add("BTU/h")
+        VB6.SetItemData(Enhet2, i2, 38)
+        i2 = Enhet2.Items.Add("ton Refr.")
+        VB6.SetItemData(Enhet2, i2, 39)
+        i2 = Enhet2.Items.Add("ch")
+        VB6.SetItemData(Enhet2, i2, 119)
+        i2 = Enhet2.Items.Add("ft lb.f/s")
+        VB6.SetItemData(Enhet2, i2, 120)
         Enhet1.SelectedIndex = 0
         Enhet2.SelectedIndex = 1
     End Sub
 
     Private Sub EnergiN_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EnergiN.Enter
-        Dim ctr As Integer
-        Dim counter As Integer = -1
-        ctr = -1
+        Dim i1 As Integer
+        Dim i2 As Integer = -1
+        i1 = -1
         vvsrör.Checked = False
         Köldmedierör.Checked = False
         Temperaturer.Checked = False
@@ -200,46 +200,46 @@ Partial Friend Class Form1
         Enhet2.Items.Clear()
 
 
-        ctr = Enhet1.Items.Add("Joule (J) SI")
-        VB6.SetItemData(Enhet1, ctr, 84)
-        ctr = Enhet1.Items.Add("kJ")
-        VB6.SetItemData(Enhet1, ctr, 26)
-        ctr = Enhet1.Items.Add("kWh")
-        VB6.SetItemData(Enhet1, ctr, 28)
-        ctr = Enhet1.Items.Add("kgm")
-        VB6.SetItemData(Enhet1, ctr, 25)
-        ctr = Enhet1.Items.Add("erg")
-        VB6.SetItemData(Enhet1, ctr, 24)
-        ctr = Enhet1.Items.Add("kcal")
-        VB6.SetItemData(Enhet1, ctr, 27)
-        ctr = Enhet1.Items.Add("hkh (metrisk)")
-        VB6.SetItemData(Enhet1, ctr, 29)
-        ctr = Enhet1.Items.Add("BTU (medel)")
-        VB6.SetItemData(Enhet1, ctr, 30)
-        ctr = Enhet1.Items.Add("ft. 1b (f)")
-        VB6.SetItemData(Enhet1, ctr, 31)
-        ctr = Enhet1.Items.Add("chh")
-        VB6.SetItemData(Enhet1, ctr, 103)
-        counter = Enhet2.Items.Add("Joule (J) SI")
-        VB6.SetItemData(Enhet2, counter, 84)
-        counter = Enhet2.Items.Add("kJ")
-        VB6.SetItemData(Enhet2, counter, 26)
-        counter = Enhet2.Items.Add("kWh")
-        VB6.SetItemData(Enhet2, counter, 28)
-        counter = Enhet2.Items.Add("kgm")
-        VB6.SetItemData(Enhet2, counter, 25)
-        counter = Enhet2.Items.Add("erg")
-        VB6.SetItemData(Enhet2, counter, 24)
-        counter = Enhet2.Items.Add("kcal")
-        VB6.SetItemData(Enhet2, counter, 27)
-        counter = Enhet2.Items.Add("hkh (metrisk)")
-        VB6.SetItemData(Enhet2, counter, 29)
-        counter = Enhet2.Items.Add("BTU (medel)")
-        VB6.SetItemData(Enhet2, counter, 30)
-        counter = Enhet2.Items.Add("ft.1b (f)")
-        VB6.SetItemData(Enhet2, counter, 31)
-        counter = Enhet2.Items.Add("chh")
-        VB6.SetItemData(Enhet2, counter, 103)
+        i1 = Enhet1.Items.Add("Joule (J) SI")
+        VB6.SetItemData(Enhet1, i1, 84)
+        i1 = Enhet1.Items.Add("kJ")
+        VB6.SetItemData(Enhet1, i1, 26)
+        i1 = Enhet1.Items.Add("kWh")
+        VB6.SetItemData(Enhet1, i1, 28)
+        i1 = Enhet1.Items.Add("kgm")
+        VB6.SetItemData(Enhet1, i1, 25)
+        i1 = Enhet1.Items.Add("erg")
+        VB6.SetItemData(Enhet1, i1, 24)
+        i1 = Enhet1.Items.Add("kcal")
+        VB6.SetItemData(Enhet1, i1, 27)
+        i1 = Enhet1.Items.Add("hkh (metrisk)")
+        VB6.SetItemData(Enhet1, i1, 29)
+        i1 = Enhet1.Items.Add("BTU (medel)")
+        VB6.SetItemData(Enhet1, i1, 30)
+        i1 = Enhet1.Items.Add("ft. 1b (f)")
+        VB6.SetItemData(Enhet1, i1, 31)
+        i1 = Enhet1.Items.Add("chh")
+        VB6.SetItemData(Enhet1, i1, 103)
+        i2 = Enhet2.Items.Add("Joule (J) SI")
+        VB6.SetItemData(Enhet2, i2, 84)
+        i2 = Enhet2.Items.Add("kJ")
+        VB6.SetItemData(Enhet2, i2, 26)
+        i2 = Enhet2.Items.Add("kWh")
+        VB6.SetItemData(Enhet2, i2, 28)
+        i2 = Enhet2.Items.Add("kgm")
+        VB6.SetItemData(Enhet2, i2, 25)
+        i2 = Enhet2.Items.Add("erg")
+        VB6.SetItemData(Enhet2, i2, 24)
+        i2 = Enhet2.Items.Add("kcal")
+        VB6.SetItemData(Enhet2, i2, 27)
+        i2 = Enhet2.Items.Add("hkh (metrisk)")
+        VB6.SetItemData(Enhet2, i2, 29)
+        i2 = Enhet2.Items.Add("BTU (medel)")
+        VB6.SetItemData(Enhet2, i2, 30)
+        i2 = Enhet2.Items.Add("ft.1b (f)")
+        VB6.SetItemData(Enhet2, i2, 31)
+        i2 = Enhet2.Items.Add("chh")
+        VB6.SetItemData(Enhet2, i2, 103)
         Enhet1.SelectedIndex = 0
         Enhet2.SelectedIndex = 1
     End Sub
