@@ -165,7 +165,7 @@ Partial Friend Class Form1
 	Private Sub Läggtill_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Läggtill.Click
 		
 		'Lägga till linjebrytningarna
-        NR = CStr(Chr(13)) & CStr(Chr(10))
+        NR = vbCrLf
         ' The first entry is written without a leading line break so the list does not start with
         ' an empty line.
         If Textbord.Text = "" Then
@@ -415,8 +415,6 @@ Partial Friend Class Form1
 	End Sub
 	
 	Public Sub Skrivut_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Skrivut.Click
-        Dim Dokumen As String = ""
-		
 		Try
 			' The document is attached before every showing, so the preview always uses
 			' PrintDocument1.
