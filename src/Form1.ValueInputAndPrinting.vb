@@ -76,7 +76,7 @@ Partial Friend Class Form1
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 1 Then
 				Värde2.Text = rörA & " mm"
 			End If
-			'v1 = “Kvadratmeter”
+			'v1 = “Ytterdiameter”
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 2 Then
 				Värde2.Text = rörA & " mm"
 			End If
@@ -100,7 +100,7 @@ Partial Friend Class Form1
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 6 Then
 				Värde2.Text = rörA * Val(Värde1.Text) * 0.001 & " m²"
 			End If
-			'v1 = “Ft²”
+			'v1 = “Inner-area”
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 7 Then
 				Värde2.Text = rörA * Val(Värde1.Text) * 0.001 & " m²"
 			End If
@@ -114,7 +114,7 @@ Partial Friend Class Form1
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 1 Then
 				Värde2.Text = rörA & " mm"
 			End If
-			'v1 = “Kvadratmeter”
+			'v1 = “Ytterdiameter”
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 2 Then
 				Värde2.Text = rörA & " mm"
 			End If
@@ -134,7 +134,7 @@ Partial Friend Class Form1
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 6 Then
 				Värde2.Text = rörA * Val(Värde1.Text) * 0.001 & " m²"
 			End If
-			'v1 = “Ft²”
+			'v1 = “Inner-area”
 			If VB6.GetItemData(Enhet2, Enhet2.SelectedIndex) = 7 Then
 				Värde2.Text = rörA * Val(Värde1.Text) * 0.001 & " m²"
 			End If
